@@ -172,8 +172,8 @@ Public Class Form1
 
     Private Sub OpenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OpenToolStripMenuItem.Click
         If OpenFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
-        ' DocumentName becomes the full path returned by the dialog, not a bare name.
-        DocumentName = OpenFileDialog1.FileName
+        ' DocumentName becomes the opened file's bare name; the folder and extension come at save.
+        DocumentName = System.IO.Path.GetFileNameWithoutExtension(OpenFileDialog1.FileName)
         Dim OpenDoc As StreamReader
         OpenDoc = New StreamReader(OpenFileDialog1.FileName)
         RTBScripts.Text = OpenDoc.ReadToEnd()
