@@ -56,9 +56,9 @@ Module UI
         Dim modal = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal AndAlso f.Visible)
         If modal Is Nothing Then Return
         ' Mono's MsgBox window keeps its message in this field; a dialog is known by its caption.
-        ' A file dialog takes its file name only through its own Open button.
         Dim message = modal.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
         Modals.Add(If(message Is Nothing, modal.Text, CStr(message.GetValue(modal))))
+        ' A file dialog takes its file name only through its own Open button.
         If TypeOf modal.AcceptButton Is Button Then
             CType(modal.AcceptButton, Button).PerformClick()
         Else
