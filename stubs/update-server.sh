@@ -13,7 +13,7 @@ mkdir -p "$www"
 printf '%s' "$version" > "$www/version.txt"
 grep -q ' scripttools.example$' /etc/hosts || echo '127.0.0.1 scripttools.example' >> /etc/hosts
 if [ ! -f "$crt" ]; then
-  openssl req -x509 -newkey rsa:2048 -nodes -days 30 -subj /CN=scripttools.example \
+  openssl req -x509 -newkey rsa:2048 -nodes -days 3650 -subj /CN=scripttools.example \
     -addext subjectAltName=DNS:scripttools.example -keyout "$key" -out "$crt" 2>/dev/null
   update-ca-certificates >/dev/null 2>&1
 fi
