@@ -274,15 +274,23 @@ Public Class Form1
     End Sub
 
     Private Sub ToolStripButton3_Click(sender As Object, e As EventArgs) Handles ToolStripButton3.Click
-        ' The version file is requested only after a ping succeeds; otherwise only the offline
-        ' flag is set.
+        ' The version file is requested only after a ping succeeds; when the ping or the request
+        ' fails, only the offline flag is set.
         If My.Computer.Network.Ping(New Uri("https://scripttools.example")) Then
             Dim q As HttpWebRequest = WebRequest.Create("https://scripttools.example/version.txt")
 
-            Dim s As HttpWebResponse = q.GetResponse
+            Dim s As HttpWebResponse
+            Try
+                s = q.GetResponse
+            Catch ex As WebException
+                offline = True
+                Exit Sub
+            End Try
             Dim rs As StreamReader = New StreamReader(s.GetResponseStream)
 
             Dim page As String = rs.ReadToEnd
+            rs.Close()
+            s.Close()
             Dim pagefind As String = versiontext
             If pagefind <> "" Then
                 If page.Contains(pagefind) Then

@@ -32,4 +32,18 @@ Public Class UpdateTests
                    Assert.Equal({"Update to 1.3.0.0!"}, UI.Modals)
                End Sub)
     End Sub
+
+    <Fact>
+    Sub StoppedServer_LeavesTheEditorOpenWithNoMessage()
+        ' The host still answers a ping, but nothing answers the version file request.
+        Using kill = Process.Start("pkill", "-f ""s_server .*scripttools-example""")
+            kill.WaitForExit()
+        End Using
+        UI.Run(Sub()
+                   Dim f = UI.StartNew("demo", 1)
+                   f.ToolStripButton3.PerformClick()
+                   Assert.Empty(UI.Modals)
+                   Assert.False(f.IsDisposed)
+               End Sub)
+    End Sub
 End Class
