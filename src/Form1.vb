@@ -401,7 +401,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button3_Click_1(sender As Object, e As EventArgs) Handles Button3.Click
-        RTBScripts.Text = RTBScripts.Text + TEnter.Text + "<iframe " & TQA.Text & "src=https://scripttools.example" & TQA.Text & "></iframe>"
+        RTBScripts.Text = RTBScripts.Text + TEnter.Text + "<iframe src=" & TQA.Text & "https://scripttools.example" & TQA.Text & "></iframe>"
     End Sub
 
     Private Sub Button4_Click_1(sender As Object, e As EventArgs) Handles Button4.Click

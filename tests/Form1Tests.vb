@@ -42,7 +42,7 @@ Public Class Form1Tests
                    Dim expected = {"", "@echo off", "title (your title)", "cls", "echo (your text)", ":your_block_name", "goto your_block_name",
                        "if %your_variable%==%your_varible_or_number% goto your_block_name", "pause",
                        "set your_variable=your_number_or_text_or_variable", "set /p your_variable=YourText:", "echo.", "timeout /t 10 >nul",
-                       "<p>YourText</p>", "<h1>YourText</h1>", "<iframe " & q & "src=https://scripttools.example" & q & "></iframe>",
+                       "<p>YourText</p>", "<h1>YourText</h1>", "<iframe src=" & q & "https://scripttools.example" & q & "></iframe>",
                        "<input type = " & q & "text" & q & " name=" & q & "Objname" & q & "value=" & q & "YourText" & q & ">",
                        "<input type = " & q & "submit" & q & "value=" & q & "YourText" & q & ">",
                        hello, "x=MSGBox(" & q & "Hello" & q & ",0+16)", "x=MSGBox(" & q & "Hello" & q & ",0+16," & q & "Title" & q & ")",
