@@ -97,17 +97,17 @@ Public Class Form1
         End If
     End Sub
     ''' <summary>
-    ''' SaveFileDialog1 is a FolderBrowserDialog, so SelectedPath is a folder. The file name comes
+    ''' FolderBrowserDialog1 asks for a folder, and SelectedPath holds it. The file name comes
     ''' from DocumentName, for example folder C:\work and name demo give C:\work\demo.fsm. The .fsm
     ''' file holds only the editor text; the extension is not stored.
     ''' </summary>
     Public Sub SaveAsScriptt()
-        Dim DlResult As DialogResult = SaveFileDialog1.ShowDialog
+        Dim DlResult As DialogResult = FolderBrowserDialog1.ShowDialog
         If DlResult = Windows.Forms.DialogResult.OK Then
             Me.Text = TitleText & " - " & DocumentName & DocumentExt
 
             'save as 
-            path = SaveFileDialog1.SelectedPath
+            path = FolderBrowserDialog1.SelectedPath
             Dim f As StreamWriter
             f = New StreamWriter(path & "\" & DocumentName & ".fsm", False)
             f.Write(RTBScripts.Text)
@@ -119,13 +119,13 @@ Public Class Form1
     ''' demo.bat, instead of .fsm.
     ''' </summary>
     Public Sub CompileAsScriptt()
-        Dim DlResult As DialogResult = SaveFileDialog1.ShowDialog
+        Dim DlResult As DialogResult = FolderBrowserDialog1.ShowDialog
         If DlResult = Windows.Forms.DialogResult.OK Then
             Me.Text = TitleText & " - " & DocumentName & DocumentExt
 
             ScriptText = RTBScripts.Text
             'save as 
-            path = SaveFileDialog1.SelectedPath
+            path = FolderBrowserDialog1.SelectedPath
             Dim f As StreamWriter
             f = New StreamWriter(path & "\" & DocumentName & DocumentExt, False)
             f.Write(RTBScripts.Text)

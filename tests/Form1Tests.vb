@@ -74,7 +74,7 @@ Public Class Form1Tests
                    Assert.Equal("Raldanix Script Maker - other.fsm", f.Text)
                    ' with no folder, Save asks for one
                    Dim folder = UI.NewFolder()
-                   f.SaveFileDialog1.SelectedPath = folder
+                   f.FolderBrowserDialog1.SelectedPath = folder
                    f.TSBSave.PerformClick()
                    Assert.Equal({"Browse For Folder"}, UI.Modals)
                    Assert.True(File.Exists(Path.Combine(folder, "other.fsm")))
@@ -101,7 +101,7 @@ Public Class Form1Tests
                    Dim f = UI.StartNew("demo", 1)
                    Dim folder = UI.NewFolder()
                    f.RTBScripts.Text = "@echo off"
-                   f.SaveFileDialog1.SelectedPath = folder
+                   f.FolderBrowserDialog1.SelectedPath = folder
                    f.SaveAsToolStripMenuItem.PerformClick()
                    f.CompileToolStripMenuItem.PerformClick()
                    Assert.Equal(2, UI.Modals.Count)
@@ -136,7 +136,7 @@ Public Class Form1Tests
                    Assert.Equal("echo opened", f.RTBScripts.Text)
                    Assert.Equal("demo", f.DocumentName)
                    Dim folder = UI.NewFolder()
-                   f.SaveFileDialog1.SelectedPath = folder
+                   f.FolderBrowserDialog1.SelectedPath = folder
                    f.SaveAsToolStripMenuItem.PerformClick()
                    Assert.Equal("echo opened", File.ReadAllText(Path.Combine(folder, "demo.fsm")))
                End Sub)
