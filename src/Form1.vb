@@ -35,7 +35,7 @@ Public Class Form1
         Me.Close()
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles BGText.Click
+    Private Sub BGText_Click(sender As Object, e As EventArgs) Handles BGText.Click
         ' TEnter's text is CR LF and TQA's text is a double quote. Every snippet starts with
         ' TEnter, so it lands on a new line, and inserting into an empty editor leaves a blank
         ' first line.
@@ -61,16 +61,16 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles BEText.Click
+    Private Sub BEText_Click(sender As Object, e As EventArgs) Handles BEText.Click
         ' In VBScript MsgBox, 0 is the OK-only button set and 16 adds the critical icon.
         RTBScripts.Text = RTBScripts.Text + TEnter.Text + "x=MSGBox(" + TQA.Text + "Hello" + TQA.Text + ",0+16)"
     End Sub
 
-    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles BETextT.Click
+    Private Sub BETextT_Click(sender As Object, e As EventArgs) Handles BETextT.Click
         RTBScripts.Text = RTBScripts.Text + TEnter.Text + "x=MSGBox(" + TQA.Text + "Hello" + TQA.Text + ",0+16," + TQA.Text + "Title" + TQA.Text + ")"
     End Sub
 
-    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles BIQTextT.Click
+    Private Sub BIQTextT_Click(sender As Object, e As EventArgs) Handles BIQTextT.Click
         ' 32 adds the question icon instead of 16.
         RTBScripts.Text = RTBScripts.Text + TEnter.Text + "x=MSGBox(" + TQA.Text + "Hello" + TQA.Text + ",0+32," + TQA.Text + "Title" + TQA.Text + ")"
     End Sub
@@ -149,14 +149,14 @@ Public Class Form1
         SaveDoc()
     End Sub
 
-    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles BCustomErrorMaker.Click
+    Private Sub BCustomErrorMaker_Click(sender As Object, e As EventArgs) Handles BCustomErrorMaker.Click
         Form2.Show()
     End Sub
 
     ''' <summary>
     ''' Inserts the same MsgBox line six times, each on its own line.
     ''' </summary>
-    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles BGTextchain.Click
+    Private Sub BGTextchain_Click(sender As Object, e As EventArgs) Handles BGTextchain.Click
         RTBScripts.Text = RTBScripts.Text + TEnter.Text + "x=MSGBox(" + TQA.Text + "Hello" + TQA.Text + ")"
         RTBScripts.Text = RTBScripts.Text + TEnter.Text + "x=MSGBox(" + TQA.Text + "Hello" + TQA.Text + ")"
         RTBScripts.Text = RTBScripts.Text + TEnter.Text + "x=MSGBox(" + TQA.Text + "Hello" + TQA.Text + ")"
@@ -205,27 +205,27 @@ Public Class Form1
         AboutBox1.Show()
     End Sub
 
-    Private Sub BBatTxt_Click(sender As Object, e As EventArgs) Handles BBatint.Click
+    Private Sub BBatint_Click(sender As Object, e As EventArgs) Handles BBatint.Click
         RTBScripts.Text = RTBScripts.Text + TEnter.Text + "@echo off"
     End Sub
 
-    Private Sub Button10_Click(sender As Object, e As EventArgs) Handles BBatTitle.Click
+    Private Sub BBatTitle_Click(sender As Object, e As EventArgs) Handles BBatTitle.Click
         RTBScripts.Text = RTBScripts.Text + TEnter.Text + "title (your title)"
     End Sub
 
-    Private Sub Button11_Click(sender As Object, e As EventArgs) Handles BBatcls.Click
+    Private Sub BBatcls_Click(sender As Object, e As EventArgs) Handles BBatcls.Click
         RTBScripts.Text = RTBScripts.Text + TEnter.Text + "cls"
     End Sub
 
-    Private Sub Button12_Click(sender As Object, e As EventArgs) Handles BBatText.Click
+    Private Sub BBatText_Click(sender As Object, e As EventArgs) Handles BBatText.Click
         RTBScripts.Text = RTBScripts.Text + TEnter.Text + "echo (your text)"
     End Sub
 
-    Private Sub Button13_Click(sender As Object, e As EventArgs) Handles BBatMakeBlock.Click
+    Private Sub BBatMakeBlock_Click(sender As Object, e As EventArgs) Handles BBatMakeBlock.Click
         RTBScripts.Text = RTBScripts.Text + TEnter.Text + ":your_block_name"
     End Sub
 
-    Private Sub Button14_Click(sender As Object, e As EventArgs) Handles BBatGoToBlock.Click
+    Private Sub BBatGoToBlock_Click(sender As Object, e As EventArgs) Handles BBatGoToBlock.Click
         RTBScripts.Text = RTBScripts.Text + TEnter.Text + "goto your_block_name"
     End Sub
 
@@ -335,7 +335,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub Button2_Click_1(sender As Object, e As EventArgs) Handles BStartNew.Click
+    Private Sub BStartNew_Click(sender As Object, e As EventArgs) Handles BStartNew.Click
         TabControl1.Visible = True
         PStart.Visible = False
         ToolStrip1.Visible = True
@@ -352,7 +352,7 @@ Public Class Form1
         StartCHeckExt()
     End Sub
 
-    Private Sub Button2_Click_2(sender As Object, e As EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         If OpenFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         DocumentName = OpenFileDialog1.FileName
         Dim OpenDoc As StreamReader
@@ -400,15 +400,15 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub Button3_Click_1(sender As Object, e As EventArgs) Handles Button3.Click
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         RTBScripts.Text = RTBScripts.Text + TEnter.Text + "<iframe src=" & TQA.Text & "https://scripttools.example" & TQA.Text & "></iframe>"
     End Sub
 
-    Private Sub Button4_Click_1(sender As Object, e As EventArgs) Handles Button4.Click
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         RTBScripts.Text = RTBScripts.Text + TEnter.Text + "<input type = " & TQA.Text & "text" & TQA.Text & " name=" & TQA.Text & "Objname" & TQA.Text & "value=" & TQA.Text & "YourText" & TQA.Text & ">"
     End Sub
 
-    Private Sub Button5_Click_1(sender As Object, e As EventArgs) Handles Button5.Click
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         RTBScripts.Text = RTBScripts.Text + TEnter.Text + "<input type = " & TQA.Text & "submit" & TQA.Text & "value=" & TQA.Text & "YourText" & TQA.Text & ">"
     End Sub
 
