@@ -101,7 +101,7 @@ Public Class Form1
     ''' from DocumentName, for example folder C:\work and name demo give C:\work\demo.fsm. The .fsm
     ''' file holds only the editor text; the extension is not stored.
     ''' </summary>
-    Public Sub SaveAsScriptt()
+    Public Sub SaveAsScript()
         Dim DlResult As DialogResult = FolderBrowserDialog1.ShowDialog
         If DlResult = Windows.Forms.DialogResult.OK Then
             Me.Text = TitleText & " - " & DocumentName & DocumentExt
@@ -118,7 +118,7 @@ Public Class Form1
     ''' Same folder prompt as Save As, but the file is written with DocumentExt, for example
     ''' demo.bat, instead of .fsm.
     ''' </summary>
-    Public Sub CompileAsScriptt()
+    Public Sub CompileAsScript()
         Dim DlResult As DialogResult = FolderBrowserDialog1.ShowDialog
         If DlResult = Windows.Forms.DialogResult.OK Then
             Me.Text = TitleText & " - " & DocumentName & DocumentExt
@@ -136,7 +136,7 @@ Public Class Form1
         ' An empty path means no folder has been chosen yet. Renaming through TTBName clears path,
         ' so the next save asks for a folder again.
         If path = "" Then
-            SaveAsScriptt()
+            SaveAsScript()
         Else
             Me.Text = TitleText & " - " & DocumentName & DocumentExt
             Dim f As StreamWriter
@@ -182,7 +182,7 @@ Public Class Form1
     End Sub
 
     Private Sub SaveAsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaveAsToolStripMenuItem.Click
-        SaveAsScriptt()
+        SaveAsScript()
     End Sub
 
     Private Sub TTBName_TextChanged(sender As Object, e As EventArgs) Handles TTBName.TextChanged
@@ -198,7 +198,7 @@ Public Class Form1
     End Sub
 
     Private Sub CompileToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CompileToolStripMenuItem.Click
-        CompileAsScriptt()
+        CompileAsScript()
     End Sub
 
     Private Sub ToolStripButton2_Click(sender As Object, e As EventArgs) Handles ToolStripButton2.Click
@@ -319,7 +319,7 @@ Public Class Form1
     ''' Uses the same index order as ToolStripComboBox1. Setting ToolStripComboBox1.SelectedIndex
     ''' also runs its handler, which assigns the same DocumentExt.
     ''' </summary>
-    Private Sub StartCHeckExt()
+    Private Sub StartCheckExt()
         If CBStartDocExt.SelectedIndex = 0 Then
             ToolStripComboBox1.SelectedIndex = 0
             DocumentExt = ".vbs"
@@ -341,7 +341,7 @@ Public Class Form1
         ToolStrip1.Visible = True
         ' Called directly because SelectedIndexChanged does not fire when the index is unchanged,
         ' for example when the user keeps the default ".bat".
-        StartCHeckExt()
+        StartCheckExt()
         DocumentName = TBStartDocNom.Text
         ' Setting TTBName.Text runs TTBName_TextChanged, which copies the name back into
         ' DocumentName and clears path.
@@ -349,7 +349,7 @@ Public Class Form1
     End Sub
 
     Private Sub CBStartDocExt_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CBStartDocExt.SelectedIndexChanged
-        StartCHeckExt()
+        StartCheckExt()
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
@@ -372,7 +372,7 @@ Public Class Form1
         RTBScripts.Text = ""
         TBStartDocNom.Text = ""
         ' If the index is already 1, no change event fires and DocumentExt keeps its previous
-        ' value until BStartNew runs StartCHeckExt.
+        ' value until BStartNew runs StartCheckExt.
         CBStartDocExt.SelectedIndex = 1
         PStart.Visible = True
         ToolStrip1.Visible = False
