@@ -43,13 +43,12 @@ Public Class Form1
     End Sub
 
     Private Sub ToolStripButton1_Click(sender As Object, e As EventArgs) Handles ToolStripButton1.Click
-        Dim UserOut = RTBScripts.Text
         Dim fs As System.IO.StreamWriter
         ' The preview is always written to "temp" plus the current extension in the working
         ' directory, overwriting the previous one. Only ".html" is shown in Form3; every other
         ' extension is started through its shell file association.
         fs = New System.IO.StreamWriter("temp" & DocumentExt, False)
-        fs.Write(UserOut)
+        fs.Write(RTBScripts.Text)
         fs.Close()
         If DocumentExt <> ".html" Then
             If My.Computer.FileSystem.FileExists("temp" & DocumentExt) Then
@@ -93,7 +92,6 @@ Public Class Form1
         'add a * to documetn name 
         If Me.Text <> TitleText & " - " & DocumentName & DocumentExt & "*" Then
             Me.Text = TitleText & " - " & DocumentName & DocumentExt & "*"
-        Else
         End If
     End Sub
     ''' <summary>
@@ -102,8 +100,7 @@ Public Class Form1
     ''' file holds only the editor text; the extension is not stored.
     ''' </summary>
     Public Sub SaveAsScript()
-        Dim DlResult As DialogResult = FolderBrowserDialog1.ShowDialog
-        If DlResult = Windows.Forms.DialogResult.OK Then
+        If FolderBrowserDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             Me.Text = TitleText & " - " & DocumentName & DocumentExt
 
             'save as 
@@ -119,8 +116,7 @@ Public Class Form1
     ''' demo.bat, instead of .fsm.
     ''' </summary>
     Public Sub CompileAsScript()
-        Dim DlResult As DialogResult = FolderBrowserDialog1.ShowDialog
-        If DlResult = Windows.Forms.DialogResult.OK Then
+        If FolderBrowserDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             Me.Text = TitleText & " - " & DocumentName & DocumentExt
 
             ScriptText = RTBScripts.Text
@@ -291,9 +287,8 @@ Public Class Form1
             Dim page As String = rs.ReadToEnd
             rs.Close()
             s.Close()
-            Dim pagefind As String = versiontext
-            If pagefind <> "" Then
-                If page.Contains(pagefind) Then
+            If versiontext <> "" Then
+                If page.Contains(versiontext) Then
                     MsgBox("This Script Maker is on it's Latest Version!", MsgBoxStyle.OkOnly, "Raldanix Script Maker")
                 Else
                     ' The old Updater.exe is removed before the download page opens, and then the
