@@ -11,7 +11,7 @@ Public Class Form1
     Public PageURL As String
     Public RTOP As Integer
     Dim TextScript As String
-    Dim offline As Object
+    Dim offline As Boolean
     ''' <summary>
     ''' On load, the start panel is moved onto the hidden Tind marker, which sits at the same point
     ''' (0, 34) as the editor split container. Setting CBStartDocExt.SelectedIndex to 1 raises its
